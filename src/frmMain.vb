@@ -308,8 +308,8 @@ Partial Public Class frmMain
                 ' adaptation field or pointer offset is added.
                 payloads(pid).start = 4
                 adaptationFieldControl = GetAdaptationFieldControl(packet)
-                If adaptationFieldControl = &H10 And adaptationFieldControl = &H11 Then
-                    payloads(pid).start += packet(payloads(pid).start)
+                If adaptationFieldControl = 2 Or adaptationFieldControl = 3 Then
+                    payloads(pid).start += packet(payloads(pid).start) + 1
                 End If
                 If payloadUnitStartIndicator = 1 Then
                     ' payloadIndex 0 means no section has begun for this PID yet.

@@ -67,6 +67,18 @@ Public Class OpenFileTests
     End Sub
 
     <Fact>
+    Public Sub ReadsSectionsAfterAnAdaptationField()
+        Using plain As New DropTarget(), adapted As New DropTarget()
+            plain.trbConfigReadPosition.Value = 0
+            plain.Drop(BroadcastStream())
+            adapted.trbConfigReadPosition.Value = 0
+            adapted.Drop(BroadcastStream(adaptationField:=True))
+            Assert.Equal("0x4E", adapted.tbEitTableId.Text)
+            Assert.Equal(Fields(plain), Fields(adapted))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ShowsTheSitOfAnM2tsFile()
         Dim sit As Byte() = Section(&H7F, {&HFF, &HFF, &HC5, 0, 0},
                                     DescriptorLoop(&HF0, Descriptor(&HC3, {0}, startAndDuration, {0, 0, 0, &HF8})),
