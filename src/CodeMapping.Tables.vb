@@ -7,12 +7,16 @@ Partial Public Class CodeMapping
         ReDim JIStoUnicode(&H7FFF)
         ReDim ARIBgaiji(&H7FFF)
 
-        ' JIS X 0208: the two bytes with their top bits set are the character's EUC-JP code.
+        ' JIS X 0208 fills rows 1 to 8 and 16 to 84: the two bytes with their top bits set are the
+        ' character's EUC-JP code. The decoder gives an unassigned code as ・ (its own code is
+        ' &H2126), ? or U+FFFD; its rows 9 to 15 and 85 to 94 hold extensions of other makers.
         Dim eucJP As System.Text.Encoding = System.Text.Encoding.GetEncoding("euc-jp")
-        For row As Integer = &H21 To &H7E
+        For row As Integer = &H21 To &H74
+            If row > &H28 And row < &H30 Then Continue For
             For cell As Integer = &H21 To &H7E
                 Dim c As String = eucJP.GetString(New Byte() {CByte(row + &H80), CByte(cell + &H80)})
-                If c.Length = 1 AndAlso c <> "?" AndAlso c <> ChrW(&HFFFD) Then
+                Dim unassigned As Boolean = c.Length <> 1 OrElse c = "?" OrElse c = ChrW(&HFFFD) OrElse (c = "・" AndAlso row * 256 + cell <> &H2126)
+                If Not unassigned Then
                     JIStoUnicode(row * 256 + cell) = CStr(AscW(c))
                 End If
             Next

@@ -15,6 +15,16 @@ Public Class DecodeStringTests
     End Sub
 
     <Fact>
+    Public Sub TheKanjiTableHoldsJisX0208Alone()
+        Dim map As New CodeMapping()
+        Assert.Equal(CStr(AscW("・"c)), map.JIStoUnicode(&H2126))
+        ' Unassigned in JIS X 0208, though the platform's EUC-JP decoder gives ・ or a maker's character.
+        Assert.Null(map.JIStoUnicode(&H222F))
+        Assert.Null(map.JIStoUnicode(&H2D21))
+        Assert.Null(map.JIStoUnicode(&H7A21))
+    End Sub
+
+    <Fact>
     Public Sub DecodesAlphanumericsThroughLockingShiftAndDesignation()
         ' LS1 puts G1 (alphanumerics) in GL, LS0 puts G0 back.
         Assert.Equal("Ab1日", Decode(&HE, &H41, &H62, &H31, &HF, &H46, &H7C))
