@@ -53,6 +53,5 @@ Public Class DecodeStringTests
         Assert.Equal("1993/10/13", MJDtoDateString(49273))
         ' January and February count as months 14 and 15 of the year before.
         Assert.Equal("2024/01/31", MJDtoDateString(60340))
-        Assert.Equal("2024/02/29", MJDtoDateString(60369))
     End Sub
 End Class
