@@ -1,11 +1,18 @@
 Partial Public Class CodeMapping
+    ' decodeString makes a CodeMapping for every text, so the tables are built once and shared.
+    Private Shared ReadOnly jisTable(&H7FFF) As String
+    Private Shared ReadOnly gaijiTable(&H7FFF) As String
+
     ''' <summary>
     ''' JIStoUnicode と ARIBgaiji を埋める。どちらも decodeString が計算する符号(0 から &H7FFF)を
     ''' 添字とし、割り当てのない符号の要素は空のまま。
     ''' </summary>
     Public Sub New()
-        ReDim JIStoUnicode(&H7FFF)
-        ReDim ARIBgaiji(&H7FFF)
+        JIStoUnicode = jisTable
+        ARIBgaiji = gaijiTable
+    End Sub
+
+    Shared Sub New()
 
         ' JIS X 0208 fills rows 1 to 8 and 16 to 84: the two bytes with their top bits set are the
         ' character's EUC-JP code. The decoder gives an unassigned code as ・ (its own code is
@@ -17,7 +24,7 @@ Partial Public Class CodeMapping
                 Dim c As String = eucJP.GetString(New Byte() {CByte(row + &H80), CByte(cell + &H80)})
                 Dim unassigned As Boolean = c.Length <> 1 OrElse c = "?" OrElse c = ChrW(&HFFFD) OrElse (c = "・" AndAlso row * 256 + cell <> &H2126)
                 If Not unassigned Then
-                    JIStoUnicode(row * 256 + cell) = CStr(AscW(c))
+                    jisTable(row * 256 + cell) = CStr(AscW(c))
                 End If
             Next
         Next
@@ -45,17 +52,17 @@ Partial Public Class CodeMapping
             Dim n As Integer = 0
             Do While n < run.Value.Length
                 Dim width As Integer = If(Char.IsHighSurrogate(run.Value(n)), 2, 1)
-                ARIBgaiji(code) = run.Value.Substring(n, width)
+                gaijiTable(code) = run.Value.Substring(n, width)
                 code += 1
                 n += width
             Loop
         Next
         ' Unicode's mapping puts &H7C3A to &H7C3F and &H7C58 to &H7C75 in the Private Use Area.
         For k As Integer = 0 To 5
-            ARIBgaiji(&H7C3A + k) = ChrW(&HE290 + k)
+            gaijiTable(&H7C3A + k) = ChrW(&HE290 + k)
         Next
         For k As Integer = 0 To 29
-            ARIBgaiji(&H7C58 + k) = ChrW(&HE2A5 + k)
+            gaijiTable(&H7C58 + k) = ChrW(&HE2A5 + k)
         Next
     End Sub
 End Class
