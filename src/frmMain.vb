@@ -350,7 +350,12 @@ Partial Public Class frmMain
                     End If
                 End If
             End If
-        Loop While readSize = 188 And (Not payloads(&H11).payloadComplete Or Not payloads(&H12).payloadComplete) And Not payloads(&H1F).payloadComplete
+            ' Reading stops once the SDT and EIT, or the SIT, are whole, but not while a table that has
+            ' begun is still short of its end.
+        Loop While readSize = 188 And ((Not payloads(&H11).payloadComplete Or Not payloads(&H12).payloadComplete) And Not payloads(&H1F).payloadComplete _
+            Or payloads(&H11).payloadIndex > 0 And Not payloads(&H11).payloadComplete _
+            Or payloads(&H12).payloadIndex > 0 And Not payloads(&H12).payloadComplete _
+            Or payloads(&H1F).payloadIndex > 0 And Not payloads(&H1F).payloadComplete)
     End Sub
 
     ''' <summary>

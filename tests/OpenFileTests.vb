@@ -29,6 +29,10 @@ Public Class OpenFileTests
             ExtendedEvent(&H11, {&H48, &H56, &H41, &H48, &H46, &H62, &H4D, &H46}, {&H45, &H37, &H35, &H24, &H4D, &H3D, &H4A, &H73}),
             Descriptor(&H54, {&H1, &HFF, &H70, &HFF})))
 
+    Shared ReadOnly sit As Byte() = Section(&H7F, {&HFF, &HFF, &HC5, 0, 0},
+                                            DescriptorLoop(&HF0, Descriptor(&HC3, {0}, startAndDuration, {0, 0, 0, &HF8})),
+                                            {&H4, &H0}, DescriptorLoop(&H80, Descriptor(&H48, {&H1}, Text(テスト放送), Text(総合テレビ))))
+
     Shared Function BroadcastStream(Optional ByVal adaptationField As Boolean = False) As String
         Return WriteStream(".ts", Packets(&H11, Sdt(&H7FE0), adaptationField).Concat(Packets(&H12, eit, adaptationField)).Concat(NullPackets(2)))
     End Function
@@ -80,9 +84,6 @@ Public Class OpenFileTests
 
     <Fact>
     Public Sub ShowsTheSitOfAnM2tsFile()
-        Dim sit As Byte() = Section(&H7F, {&HFF, &HFF, &HC5, 0, 0},
-                                    DescriptorLoop(&HF0, Descriptor(&HC3, {0}, startAndDuration, {0, 0, 0, &HF8})),
-                                    {&H4, &H0}, DescriptorLoop(&H80, Descriptor(&H48, {&H1}, Text(テスト放送), Text(総合テレビ))))
         Using form As New DropTarget()
             form.trbConfigReadPosition.Value = 0
             form.Drop(WriteStream(".m2ts", Packets(&H1F, sit).Concat(NullPackets(3)), timestamp:=True))
@@ -92,6 +93,19 @@ Public Class OpenFileTests
             Assert.Equal({"2024/05/03", "21:30:00", "00:30:00"},
                          {form.tbPtstdEventStartTimeMJD.Text, form.tbPtstdEventStartTimeBCD.Text, form.tbPtstdDuration.Text})
             Assert.Equal("総合テレビ", form.tbSdServiceName.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReadsOnUntilATableItHasBegunIsWhole()
+        ' The SIT is whole (a second one begins) while the EIT's second packet is still to come.
+        Dim eitPackets As List(Of Byte()) = Packets(&H12, eit)
+        Using form As New DropTarget()
+            form.trbConfigReadPosition.Value = 0
+            form.Drop(WriteStream(".ts", {eitPackets(0)}.Concat(Packets(&H1F, sit)).Concat(Packets(&H1F, sit)).Concat(eitPackets.Skip(1)).Concat(NullPackets(2))))
+            Assert.Equal("0x7F", form.tbSitTableId.Text)
+            Assert.Equal(String.Concat(Enumerable.Repeat("晴れ", 50)), form.tbSedProgramDescription.Text)
+            Assert.Equal("天気", form.tbCdContentNibbleLevel1_2.Text)
         End Using
     End Sub
 
