@@ -328,6 +328,9 @@ Partial Public Class frmMain
                         payloads(pid).start += 1
                         If Not payloads(pid).payloadComplete Then
                             For i As Integer = payloads(pid).start To payloads(pid).start + packet(payloads(pid).start - 1) - 1
+                                ' A section is at most 4,096 bytes, so what would run past the buffer
+                                ' is stuffing or a later section, and is not kept.
+                                If payloads(pid).payloadIndex = payloads(pid).data.Length Then Exit For
                                 payloads(pid).data(payloads(pid).payloadIndex) = packet(i)
                                 payloads(pid).payloadIndex += 1
                             Next
@@ -343,6 +346,7 @@ Partial Public Class frmMain
                     If payloads(pid).payloadIndex > 0 Then
                         If Not payloads(pid).payloadComplete Then
                             For i As Integer = payloads(pid).start To packet.Length - 1
+                                If payloads(pid).payloadIndex = payloads(pid).data.Length Then Exit For
                                 payloads(pid).data(payloads(pid).payloadIndex) = packet(i)
                                 payloads(pid).payloadIndex += 1
                             Next

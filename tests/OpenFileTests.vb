@@ -110,6 +110,20 @@ Public Class OpenFileTests
     End Sub
 
     <Fact>
+    Public Sub ShowsAnEitSectionOfNearlyTheLargestLength()
+        ' 4,073 bytes: with the stuffing after it, its packets carry more than the section holds.
+        Dim filler As Byte() = Concat(Enumerable.Repeat(Descriptor(&HC1, New Byte(249) {}), 16).ToArray())
+        Dim longEit As Byte() = Section(&H4E, {&H4, &H0, &HC3, 0, 0, &H7F, &HE0, &H7F, &HE0, 0, &H4E, &H0, &H1}, startAndDuration,
+                                        DescriptorLoop(&H80, Descriptor(&H4D, jpn, Text(&H45, &H37, &H35, &H24), Text()), filler))
+        Using form As New DropTarget()
+            form.trbConfigReadPosition.Value = 0
+            form.Drop(WriteStream(".ts", Packets(&H12, longEit).Concat(NullPackets(2))))
+            Assert.Equal((longEit.Length - 3).ToString(), form.tbEitSectionLength.Text)
+            Assert.Equal("天気", form.tbSedProgramName.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ReadsFromTheReadPosition()
         ' Each half of the file carries its own SDT.
         Dim path As String = WriteStream(".ts", Packets(&H11, Sdt(&H7FE1)).Concat(NullPackets(3)).Concat(Packets(&H11, Sdt(&H7FE2))).Concat(NullPackets(3)))
