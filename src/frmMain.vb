@@ -149,7 +149,7 @@ Partial Public Class frmMain
     ''' 表示テキストの初期化
     ''' </summary>
     Private Sub ClearForm()
-        Text = "m2ts Viewer"
+        Text = FormText
 
         ' EIT
         tbEitTableId.Text = ""
@@ -249,7 +249,7 @@ Partial Public Class frmMain
         If tsf.IsEffectiveFile() = False Then
             MsgBox("有効なMPEG2-TSファイルではありません。", MsgBoxStyle.Critical)
         Else
-            Me.Text = (FileName + " - m2ts Viewer")
+            Me.Text = FileName + " - " + FormText
 
             ' PATの解析(今のところ実装しない)
 
@@ -261,19 +261,19 @@ Partial Public Class frmMain
             tsf.Close()
 
             ' SDTの解析
-            If payloads(&H11).payloadIndex > 0 Then
+            If payloads(PID_SDT).payloadIndex > 0 Then
                 ' payloadIndex > 0 means at least one SDT section start was captured. Without it,
                 ' every table field would be decoded from unfilled buffer bytes.
                 parseSDT(payloads)
             End If
 
             ' EITの解析
-            If payloads(&H12).payloadIndex > 0 Then
+            If payloads(PID_EIT).payloadIndex > 0 Then
                 parseEIT(payloads)
             End If
 
             ' SITの解析
-            If payloads(&H1F).payloadIndex > 0 Then
+            If payloads(PID_SIT).payloadIndex > 0 Then
                 parseSIT(payloads)
             End If
 
@@ -303,7 +303,7 @@ Partial Public Class frmMain
             pid = GetPID(packet)
             ' Only the SDT (0x11), EIT (0x12) and SIT (0x1F) PIDs are buffered. Every other packet
             ' is read and skipped.
-            If pid = &H11 Or pid = &H12 Or pid = &H1F Then
+            If pid = PID_SDT Or pid = PID_EIT Or pid = PID_SIT Then
                 ' Reset to 4 on every packet to skip the 4-byte TS header. This happens before any
                 ' adaptation field or pointer offset is added.
                 payloads(pid).start = 4
@@ -356,10 +356,10 @@ Partial Public Class frmMain
             End If
             ' Reading stops once the SDT and EIT, or the SIT, are whole, but not while a table that has
             ' begun is still short of its end.
-        Loop While readSize = 188 And ((Not payloads(&H11).payloadComplete Or Not payloads(&H12).payloadComplete) And Not payloads(&H1F).payloadComplete _
-            Or payloads(&H11).payloadIndex > 0 And Not payloads(&H11).payloadComplete _
-            Or payloads(&H12).payloadIndex > 0 And Not payloads(&H12).payloadComplete _
-            Or payloads(&H1F).payloadIndex > 0 And Not payloads(&H1F).payloadComplete)
+        Loop While readSize = 188 And ((Not payloads(PID_SDT).payloadComplete Or Not payloads(PID_EIT).payloadComplete) And Not payloads(PID_SIT).payloadComplete _
+            Or payloads(PID_SDT).payloadIndex > 0 And Not payloads(PID_SDT).payloadComplete _
+            Or payloads(PID_EIT).payloadIndex > 0 And Not payloads(PID_EIT).payloadComplete _
+            Or payloads(PID_SIT).payloadIndex > 0 And Not payloads(PID_SIT).payloadComplete)
     End Sub
 
     ''' <summary>
@@ -377,18 +377,18 @@ Partial Public Class frmMain
         Dim sectionLength As Integer
         Dim sectionNumber As Integer
 
-        Dim tableId As Integer = payloads(&H11).data(0)
+        Dim tableId As Integer = payloads(PID_SDT).data(0)
         ' section_length is 12 bits: the low nibble of byte 1 followed by byte 2. With data(1) =
         ' 0xF1 and data(2) = 0x23, the length is 0x123 = 291.
-        sectionLength = (payloads(&H11).data(1) And &HF) * 256 + payloads(&H11).data(2)
-        Dim transportStreamId As Integer = payloads(&H11).data(3) * 256 + payloads(&H11).data(4)
+        sectionLength = (payloads(PID_SDT).data(1) And &HF) * 256 + payloads(PID_SDT).data(2)
+        Dim transportStreamId As Integer = payloads(PID_SDT).data(3) * 256 + payloads(PID_SDT).data(4)
         ' version_number is bits 1 to 5 of byte 5, and current_next_indicator is bit 0. With byte
         ' 0xC3, the version is (0xC3 And 0x3E) >> 1 = 1 and the indicator is 1.
-        Dim versionNumber As Integer = (payloads(&H11).data(5) And &H3E) >> 1
-        currentNextIndicator = payloads(&H11).data(5) And &H1
-        sectionNumber = payloads(&H11).data(6)
-        lastSectionNumber = payloads(&H11).data(7)
-        originalNetworkId = payloads(&H11).data(8) * 256 + payloads(&H11).data(9)
+        Dim versionNumber As Integer = (payloads(PID_SDT).data(5) And &H3E) >> 1
+        currentNextIndicator = payloads(PID_SDT).data(5) And &H1
+        sectionNumber = payloads(PID_SDT).data(6)
+        lastSectionNumber = payloads(PID_SDT).data(7)
+        originalNetworkId = payloads(PID_SDT).data(8) * 256 + payloads(PID_SDT).data(9)
 
         tbSdtTableId.Text = "0x" + tableId.ToString("X2")
         tbSdtSectionLength.Text = sectionLength.ToString()
@@ -401,20 +401,20 @@ Partial Public Class frmMain
         tbSdtOriginalNetworkId.Text = "0x" + originalNetworkId.ToString("X2")
 
         ' 記述子の解析
-        descriptorsLoopLength = (payloads(&H11).data(14) And &HF) * 256 + payloads(&H11).data(15)
+        descriptorsLoopLength = (payloads(PID_SDT).data(14) And &HF) * 256 + payloads(PID_SDT).data(15)
         ' Bytes 11 to 15 are the first service entry: service_id, flags, and the descriptor loop
         ' length read above. Descriptors start at 16, so only the first service's descriptors are
         ' parsed.
         index = 16
         Do
-            descriptorTag = payloads(&H11).data(index)
-            descriptorLength = payloads(&H11).data(index + 1)
+            descriptorTag = payloads(PID_SDT).data(index)
+            descriptorLength = payloads(PID_SDT).data(index + 1)
             If descriptorTag = &HFF Then
                 Exit Do
             End If
             Console.WriteLine("SDT記述子タグ=" + descriptorTag.ToString("X2"))
             Console.WriteLine("SDT記述子長=" & descriptorLength)
-            parseDescriptor(&H11, payloads, descriptorTag, index)
+            parseDescriptor(PID_SDT, payloads, descriptorTag, index)
             ' A descriptor's length byte excludes its own tag and length bytes. A descriptor at 16
             ' with length 0x10 is followed by the next one at 34.
             index = index + descriptorLength + 2
@@ -446,27 +446,27 @@ Partial Public Class frmMain
         Dim startTimeMJD As Integer
         Dim startTimeSecond As Integer
 
-        Dim tableId As Integer = payloads(&H12).data(0)
-        sectionLength = (payloads(&H12).data(1) And &HF) * 256 + payloads(&H12).data(2)
-        serviceId = payloads(&H12).data(3) * 256 + payloads(&H12).data(4)
+        Dim tableId As Integer = payloads(PID_EIT).data(0)
+        sectionLength = (payloads(PID_EIT).data(1) And &HF) * 256 + payloads(PID_EIT).data(2)
+        serviceId = payloads(PID_EIT).data(3) * 256 + payloads(PID_EIT).data(4)
         Dim transportStreamId As Integer
-        Dim versionNumber As Integer = (payloads(&H12).data(5) And &H3E) >> 1
-        currentNextIndicator = payloads(&H12).data(5) And &H1
-        sectionNumber = payloads(&H12).data(6)
-        lastSectionNumber = payloads(&H12).data(7)
-        transportStreamId = payloads(&H12).data(8) * 256 + payloads(&H12).data(9)
-        originalNetworkId = payloads(&H12).data(10) * 256 + payloads(&H12).data(11)
-        segmentLastSectionNumber = payloads(&H12).data(12)
-        lastTableId = payloads(&H12).data(13)
+        Dim versionNumber As Integer = (payloads(PID_EIT).data(5) And &H3E) >> 1
+        currentNextIndicator = payloads(PID_EIT).data(5) And &H1
+        sectionNumber = payloads(PID_EIT).data(6)
+        lastSectionNumber = payloads(PID_EIT).data(7)
+        transportStreamId = payloads(PID_EIT).data(8) * 256 + payloads(PID_EIT).data(9)
+        originalNetworkId = payloads(PID_EIT).data(10) * 256 + payloads(PID_EIT).data(11)
+        segmentLastSectionNumber = payloads(PID_EIT).data(12)
+        lastTableId = payloads(PID_EIT).data(13)
         ' start_time is a 16-bit MJD day number followed by three BCD bytes for hour, minute and
         ' second. duration uses the same three-byte BCD form.
-        startTimeMJD = payloads(&H12).data(16) * 256 + payloads(&H12).data(17)
-        startTimeHour = payloads(&H12).data(18)
-        startTimeMinute = payloads(&H12).data(19)
-        startTimeSecond = payloads(&H12).data(20)
-        durationHour = payloads(&H12).data(21)
-        durationMinute = payloads(&H12).data(22)
-        durationSecond = payloads(&H12).data(23)
+        startTimeMJD = payloads(PID_EIT).data(16) * 256 + payloads(PID_EIT).data(17)
+        startTimeHour = payloads(PID_EIT).data(18)
+        startTimeMinute = payloads(PID_EIT).data(19)
+        startTimeSecond = payloads(PID_EIT).data(20)
+        durationHour = payloads(PID_EIT).data(21)
+        durationMinute = payloads(PID_EIT).data(22)
+        durationSecond = payloads(PID_EIT).data(23)
 
         tbEitTableId.Text = "0x" + tableId.ToString("X2")
         tbEitSectionLength.Text = sectionLength.ToString()
@@ -486,19 +486,19 @@ Partial Public Class frmMain
         tbEitDuration.Text = durationHour.ToString("X2") + ":" + durationMinute.ToString("X2") + ":" + durationSecond.ToString("X2")
 
         ' 記述子の解析
-        descriptorsLoopLength = (payloads(&H12).data(24) And &HF) * 256 + payloads(&H12).data(25)
+        descriptorsLoopLength = (payloads(PID_EIT).data(24) And &HF) * 256 + payloads(PID_EIT).data(25)
         ' Bytes 14 to 25 are the first event entry: event_id, start_time, duration, and the loop
         ' length. Descriptors start at 26, so only the first event is parsed.
         index = 26
         Do
-            descriptorTag = payloads(&H12).data(index)
-            descriptorLength = payloads(&H12).data(index + 1)
+            descriptorTag = payloads(PID_EIT).data(index)
+            descriptorLength = payloads(PID_EIT).data(index + 1)
             If descriptorTag = &HFF Then
                 Exit Do
             End If
             Console.WriteLine("EIT記述子タグ=" + descriptorTag.ToString("X2"))
             Console.WriteLine("EIT記述子長=" & descriptorLength)
-            parseDescriptor(&H12, payloads, descriptorTag, index)
+            parseDescriptor(PID_EIT, payloads, descriptorTag, index)
             index = index + descriptorLength + 2
         Loop While index < 26 + descriptorsLoopLength
     End Sub
@@ -518,16 +518,16 @@ Partial Public Class frmMain
         Dim sectionNumber As Integer
         Dim serviceLoopLength As Integer
 
-        Dim tableId As Integer = payloads(&H1F).data(0)
-        sectionLength = (payloads(&H1F).data(1) And &HF) * 256 + payloads(&H1F).data(2)
+        Dim tableId As Integer = payloads(PID_SIT).data(0)
+        sectionLength = (payloads(PID_SIT).data(1) And &HF) * 256 + payloads(PID_SIT).data(2)
         Dim transmissionInfoLoopLength As Integer
-        Dim versionNumber As Integer = (payloads(&H1F).data(5) And &H3E) >> 1
-        currentNextIndicator = payloads(&H1F).data(5) And &H1
-        sectionNumber = payloads(&H1F).data(6)
-        lastSectionNumber = payloads(&H1F).data(7)
+        Dim versionNumber As Integer = (payloads(PID_SIT).data(5) And &H3E) >> 1
+        currentNextIndicator = payloads(PID_SIT).data(5) And &H1
+        sectionNumber = payloads(PID_SIT).data(6)
+        lastSectionNumber = payloads(PID_SIT).data(7)
         ' Bytes 3 and 4 are skipped and not displayed. The transmission info loop length is 12
         ' bits in bytes 8 and 9, and its descriptors start at byte 10.
-        transmissionInfoLoopLength = (payloads(&H1F).data(8) And &HF) * 256 + payloads(&H1F).data(9)
+        transmissionInfoLoopLength = (payloads(PID_SIT).data(8) And &HF) * 256 + payloads(PID_SIT).data(9)
 
         tbSitTableId.Text = "0x" + tableId.ToString("X2")
         tbSitSectionLength.Text = sectionLength.ToString()
@@ -540,28 +540,28 @@ Partial Public Class frmMain
         ' 伝送情報ループの記述子の解析
         index = 10
         Do
-            descriptorTag = payloads(&H1F).data(index)
-            descriptorLength = payloads(&H1F).data(index + 1)
+            descriptorTag = payloads(PID_SIT).data(index)
+            descriptorLength = payloads(PID_SIT).data(index + 1)
             If descriptorTag = &HFF Then
                 Exit Do
             End If
-            parseDescriptor(&H1F, payloads, descriptorTag, index)
+            parseDescriptor(PID_SIT, payloads, descriptorTag, index)
             index = index + descriptorLength + 2
         Loop While index < 10 + transmissionInfoLoopLength
 
         ' サービスループの記述子の解析
         serviceLoopStart = index
-        serviceLoopLength = (payloads(&H1F).data(index + 2) And &HF) * 256 + payloads(&H1F).data(index + 3)
+        serviceLoopLength = (payloads(PID_SIT).data(index + 2) And &HF) * 256 + payloads(PID_SIT).data(index + 3)
         index = index + 4
         Do
-            descriptorTag = payloads(&H1F).data(index)
-            descriptorLength = payloads(&H1F).data(index + 1)
+            descriptorTag = payloads(PID_SIT).data(index)
+            descriptorLength = payloads(PID_SIT).data(index + 1)
             If descriptorTag = &HFF Then
                 Exit Do
             End If
             Console.WriteLine("SIT記述子タグ=" + descriptorTag.ToString("X2"))
             Console.WriteLine("SIT記述子長=" & descriptorLength)
-            parseDescriptor(&H1F, payloads, descriptorTag, index)
+            parseDescriptor(PID_SIT, payloads, descriptorTag, index)
             index = index + descriptorLength + 2
         Loop While index < serviceLoopStart + 4 + serviceLoopLength
     End Sub
