@@ -146,7 +146,7 @@ Partial Public Class frmMain
     Friend WithEvents tbCdContentNibbleLevel1_1 As System.Windows.Forms.TextBox
     Friend WithEvents lblCdContentNibbleLevel1_2 As System.Windows.Forms.Label
     Friend WithEvents lblCdContentNibbleLevel1_1 As System.Windows.Forms.Label
-    Friend WithEvents tbAbout As System.Windows.Forms.TabPage
+    Friend WithEvents tpAbout As System.Windows.Forms.TabPage
     Friend WithEvents tbCdContentNibbleLevel3_2 As System.Windows.Forms.TextBox
     Friend WithEvents tbCdContentNibbleLevel3_1 As System.Windows.Forms.TextBox
     Friend WithEvents lblCdContentNibbleLevel3_2 As System.Windows.Forms.Label
@@ -161,7 +161,7 @@ Partial Public Class frmMain
     Friend WithEvents llURL As System.Windows.Forms.LinkLabel
     Friend WithEvents lblCopyright As System.Windows.Forms.Label
     Friend WithEvents lblVersion As System.Windows.Forms.Label
-    Friend WithEvents v As System.Windows.Forms.GroupBox
+    Friend WithEvents gbSdt As System.Windows.Forms.GroupBox
     Friend WithEvents tbSdtTableId As System.Windows.Forms.TextBox
     Friend WithEvents lblSdtTableId As System.Windows.Forms.Label
     Friend WithEvents tbSdtCurrentNextIndicator As System.Windows.Forms.TextBox

@@ -52,7 +52,7 @@ Partial Class frmMain
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.tcMain = New System.Windows.Forms.TabControl()
         Me.tpPSI_SI = New System.Windows.Forms.TabPage()
-        Me.v = New System.Windows.Forms.GroupBox()
+        Me.gbSdt = New System.Windows.Forms.GroupBox()
         Me.tbSdtOriginalNetworkId = New System.Windows.Forms.TextBox()
         Me.lblSdtOriginalNetworkId = New System.Windows.Forms.Label()
         Me.tbSdtLastSectionNumber = New System.Windows.Forms.TextBox()
@@ -156,7 +156,7 @@ Partial Class frmMain
         Me.trbConfigReadPosition = New System.Windows.Forms.TrackBar()
         Me.tbConfigReadPosition = New System.Windows.Forms.TextBox()
         Me.lblConfigReadPosition = New System.Windows.Forms.Label()
-        Me.tbAbout = New System.Windows.Forms.TabPage()
+        Me.tpAbout = New System.Windows.Forms.TabPage()
         Me.llERB = New System.Windows.Forms.LinkLabel()
         Me.llEMail = New System.Windows.Forms.LinkLabel()
         Me.llURL = New System.Windows.Forms.LinkLabel()
@@ -167,7 +167,7 @@ Partial Class frmMain
         Me.ToolStrip1.SuspendLayout()
         Me.tcMain.SuspendLayout()
         Me.tpPSI_SI.SuspendLayout()
-        Me.v.SuspendLayout()
+        Me.gbSdt.SuspendLayout()
         Me.gbSit.SuspendLayout()
         Me.gbEit.SuspendLayout()
         Me.tpDescriptor1.SuspendLayout()
@@ -181,7 +181,7 @@ Partial Class frmMain
         Me.tpConfiguration.SuspendLayout()
         Me.gbConfiguration.SuspendLayout()
         CType(Me.trbConfigReadPosition, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.tbAbout.SuspendLayout()
+        Me.tpAbout.SuspendLayout()
         CType(Me.pbIcon, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -522,7 +522,7 @@ Partial Class frmMain
         Me.tcMain.Controls.Add(Me.tpDescriptor1)
         Me.tcMain.Controls.Add(Me.tpDescriptor2)
         Me.tcMain.Controls.Add(Me.tpConfiguration)
-        Me.tcMain.Controls.Add(Me.tbAbout)
+        Me.tcMain.Controls.Add(Me.tpAbout)
         Me.tcMain.Location = New System.Drawing.Point(12, 52)
         Me.tcMain.Name = "tcMain"
         Me.tcMain.SelectedIndex = 0
@@ -531,7 +531,7 @@ Partial Class frmMain
         '
         'tpPSI_SI
         '
-        Me.tpPSI_SI.Controls.Add(Me.v)
+        Me.tpPSI_SI.Controls.Add(Me.gbSdt)
         Me.tpPSI_SI.Controls.Add(Me.gbSit)
         Me.tpPSI_SI.Controls.Add(Me.gbEit)
         Me.tpPSI_SI.Location = New System.Drawing.Point(4, 22)
@@ -542,30 +542,30 @@ Partial Class frmMain
         Me.tpPSI_SI.Text = "PSI/SI"
         Me.tpPSI_SI.UseVisualStyleBackColor = True
         '
-        'v
+        'gbSdt
         '
-        Me.v.Controls.Add(Me.tbSdtOriginalNetworkId)
-        Me.v.Controls.Add(Me.lblSdtOriginalNetworkId)
-        Me.v.Controls.Add(Me.tbSdtLastSectionNumber)
-        Me.v.Controls.Add(Me.lblSdtLastSectionNumber)
-        Me.v.Controls.Add(Me.tbSdtSectionNumber)
-        Me.v.Controls.Add(Me.lblSdtSectionNumber)
-        Me.v.Controls.Add(Me.tbSdtCurrentNextIndicator)
-        Me.v.Controls.Add(Me.lblSdtCurrentNextIndicator)
-        Me.v.Controls.Add(Me.tbSdtTransportStreamId)
-        Me.v.Controls.Add(Me.lblSdtTransportStreamId)
-        Me.v.Controls.Add(Me.tbSdtVersionNumber)
-        Me.v.Controls.Add(Me.lblSdtVersionNumber)
-        Me.v.Controls.Add(Me.tbSdtSectionLength)
-        Me.v.Controls.Add(Me.lblSdtSectionLength)
-        Me.v.Controls.Add(Me.tbSdtTableId)
-        Me.v.Controls.Add(Me.lblSdtTableId)
-        Me.v.Location = New System.Drawing.Point(266, 193)
-        Me.v.Name = "v"
-        Me.v.Size = New System.Drawing.Size(254, 203)
-        Me.v.TabIndex = 24
-        Me.v.TabStop = False
-        Me.v.Text = "SDT"
+        Me.gbSdt.Controls.Add(Me.tbSdtOriginalNetworkId)
+        Me.gbSdt.Controls.Add(Me.lblSdtOriginalNetworkId)
+        Me.gbSdt.Controls.Add(Me.tbSdtLastSectionNumber)
+        Me.gbSdt.Controls.Add(Me.lblSdtLastSectionNumber)
+        Me.gbSdt.Controls.Add(Me.tbSdtSectionNumber)
+        Me.gbSdt.Controls.Add(Me.lblSdtSectionNumber)
+        Me.gbSdt.Controls.Add(Me.tbSdtCurrentNextIndicator)
+        Me.gbSdt.Controls.Add(Me.lblSdtCurrentNextIndicator)
+        Me.gbSdt.Controls.Add(Me.tbSdtTransportStreamId)
+        Me.gbSdt.Controls.Add(Me.lblSdtTransportStreamId)
+        Me.gbSdt.Controls.Add(Me.tbSdtVersionNumber)
+        Me.gbSdt.Controls.Add(Me.lblSdtVersionNumber)
+        Me.gbSdt.Controls.Add(Me.tbSdtSectionLength)
+        Me.gbSdt.Controls.Add(Me.lblSdtSectionLength)
+        Me.gbSdt.Controls.Add(Me.tbSdtTableId)
+        Me.gbSdt.Controls.Add(Me.lblSdtTableId)
+        Me.gbSdt.Location = New System.Drawing.Point(266, 193)
+        Me.gbSdt.Name = "gbSdt"
+        Me.gbSdt.Size = New System.Drawing.Size(254, 203)
+        Me.gbSdt.TabIndex = 24
+        Me.gbSdt.TabStop = False
+        Me.gbSdt.Text = "SDT"
         '
         'tbSdtOriginalNetworkId
         '
@@ -1573,21 +1573,21 @@ Partial Class frmMain
         Me.lblConfigReadPosition.TabIndex = 0
         Me.lblConfigReadPosition.Text = "読み出し位置"
         '
-        'tbAbout
+        'tpAbout
         '
-        Me.tbAbout.Controls.Add(Me.llERB)
-        Me.tbAbout.Controls.Add(Me.llEMail)
-        Me.tbAbout.Controls.Add(Me.llURL)
-        Me.tbAbout.Controls.Add(Me.lblCopyright)
-        Me.tbAbout.Controls.Add(Me.lblVersion)
-        Me.tbAbout.Controls.Add(Me.pbIcon)
-        Me.tbAbout.Location = New System.Drawing.Point(4, 22)
-        Me.tbAbout.Name = "tbAbout"
-        Me.tbAbout.Padding = New System.Windows.Forms.Padding(3)
-        Me.tbAbout.Size = New System.Drawing.Size(531, 422)
-        Me.tbAbout.TabIndex = 4
-        Me.tbAbout.Text = "情報"
-        Me.tbAbout.UseVisualStyleBackColor = True
+        Me.tpAbout.Controls.Add(Me.llERB)
+        Me.tpAbout.Controls.Add(Me.llEMail)
+        Me.tpAbout.Controls.Add(Me.llURL)
+        Me.tpAbout.Controls.Add(Me.lblCopyright)
+        Me.tpAbout.Controls.Add(Me.lblVersion)
+        Me.tpAbout.Controls.Add(Me.pbIcon)
+        Me.tpAbout.Location = New System.Drawing.Point(4, 22)
+        Me.tpAbout.Name = "tpAbout"
+        Me.tpAbout.Padding = New System.Windows.Forms.Padding(3)
+        Me.tpAbout.Size = New System.Drawing.Size(531, 422)
+        Me.tpAbout.TabIndex = 4
+        Me.tpAbout.Text = "情報"
+        Me.tpAbout.UseVisualStyleBackColor = True
         '
         'llERB
         '
@@ -1670,8 +1670,8 @@ Partial Class frmMain
         Me.ToolStrip1.PerformLayout()
         Me.tcMain.ResumeLayout(False)
         Me.tpPSI_SI.ResumeLayout(False)
-        Me.v.ResumeLayout(False)
-        Me.v.PerformLayout()
+        Me.gbSdt.ResumeLayout(False)
+        Me.gbSdt.PerformLayout()
         Me.gbSit.ResumeLayout(False)
         Me.gbSit.PerformLayout()
         Me.gbEit.ResumeLayout(False)
@@ -1694,8 +1694,8 @@ Partial Class frmMain
         Me.gbConfiguration.ResumeLayout(False)
         Me.gbConfiguration.PerformLayout()
         CType(Me.trbConfigReadPosition, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.tbAbout.ResumeLayout(False)
-        Me.tbAbout.PerformLayout()
+        Me.tpAbout.ResumeLayout(False)
+        Me.tpAbout.PerformLayout()
         CType(Me.pbIcon, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -23,10 +23,10 @@ Public Class FormTests
             form.オプションOToolStripMenuItem.PerformClick()
             Assert.Same(form.tpConfiguration, form.tcMain.SelectedTab)
             form.バージョン情報AToolStripMenuItem.PerformClick()
-            Assert.Same(form.tbAbout, form.tcMain.SelectedTab)
+            Assert.Same(form.tpAbout, form.tcMain.SelectedTab)
             form.tcMain.SelectedIndex = 0
             form.ヘルプLToolStripButton.PerformClick()
-            Assert.Same(form.tbAbout, form.tcMain.SelectedTab)
+            Assert.Same(form.tpAbout, form.tcMain.SelectedTab)
         End Using
     End Sub
 
