@@ -9,16 +9,13 @@ Public Class TransportStreamFile
 
         Dim fileInfo As New System.IO.FileInfo(path)
         Dim size As Long = fileInfo.Length
-        Dim read_size As Integer
 
         ' For example, a 1000-byte file at 50 starts at byte 500.
         Dim pos As Long = size * readPosition / 100
         Dim seek As Long = 0
-
-        seek = 0
         Do
             fs.Seek(pos + seek, IO.SeekOrigin.Begin)
-            read_size = fs.Read(buffer, 0, buffer.Length)
+            fs.Read(buffer, 0, buffer.Length)
 
             If buffer(0) = &H47 And buffer(188) = &H47 And buffer(376) = &H47 And buffer(564) = &H47 Then
                 offset = 0

@@ -15,7 +15,6 @@ Partial Public Class frmMain
             ReDim Preserve eedItem(Math.Max(required, eedItem.Length * 2) - 1)
         End If
 
-        Dim ix As Integer
         Dim i, j As Integer
 
         If (eedItemIndex > 0) And (lengthOfItem > 0) Then
@@ -49,8 +48,6 @@ Partial Public Class frmMain
 
             eedItemIndex += 15
         End If
-
-        ix = eedItemIndex
 
         For i = 0 To lengthOfItem - 1
             eedItem(eedItemIndex) = payloads(pid).data(descriptorIndex + 7 + 1 + i)
@@ -86,7 +83,6 @@ Partial Public Class frmMain
             eedItemIndex += 15
         End If
 
-        ix = eedItemIndex
         For j = 0 To lengthOfText - 1
             eedItem(eedItemIndex) = payloads(pid).data(descriptorIndex + 8 + 1 + lengthOfItem + j)
             eedItemIndex += 1
